@@ -1,0 +1,52 @@
+Partial Class SysRptDetails
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents C_dteworkedDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents C_tag3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_tag2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_tag1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_caseno2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_rptnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_keyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_oaddr3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_oaddr2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_oaddr1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_onameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_baddr3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_baddr2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_baddr1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_bnameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_saddr3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_saddr2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_saddr1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_snameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SysDataBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SysDataTableAdapter As GalsaBex.GalsaBexDataSetTableAdapters.SysDataTableAdapter
+    Friend WithEvents m_StateLicNo As System.Windows.Forms.TextBox
+    Friend WithEvents m_LicRegNo As System.Windows.Forms.TextBox
+    Friend WithEvents BaseBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdSaveAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdRefresh As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents CmdCancelEdit As System.Windows.Forms.Button
+    Friend WithEvents CmdAddNewRec As System.Windows.Forms.Button
+    Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShape2 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents CmdApply As System.Windows.Forms.Button
+    Friend WithEvents DetailsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents CmdAddr1Sch As System.Windows.Forms.Button
+    Friend WithEvents CmdAddr3Fill As System.Windows.Forms.Button
+    Friend WithEvents CmdAddr3Sch As System.Windows.Forms.Button
+    Friend WithEvents CmdAddr2Fill As System.Windows.Forms.Button
+    Friend WithEvents CmdAddr2Sch As System.Windows.Forms.Button
+    Friend WithEvents C_typerpt5CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_typerpt4CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_typerpt3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_typerpt2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_typerpt1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_pdescrip3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_pdescrip2TextBox As System.Windows.Forms.TextBox
+End Class

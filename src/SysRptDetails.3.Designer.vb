@@ -1,0 +1,55 @@
+Partial Class SysRptDetails
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents C_pdescrip1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SelOptionsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SelOptionsTableAdapter As GalsaBex.GalsaBexDataSetTableAdapters.SelOptionsTableAdapter
+    Friend WithEvents C_findings4CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_findings3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_findings2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_findings1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_findings7CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_findings6CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_findings5CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_findings8CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents CmdDelete As System.Windows.Forms.Button
+    Friend WithEvents C_dteaddedTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_dteupdatedTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_imglockedCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents m_ReportCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents m_ImageHeader As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents m_PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents m_DiagramHeader As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents CmdOpenWord As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents CmdRefreshDia As System.Windows.Forms.Button
+    Friend WithEvents Item_C_keyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_rptnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_spare1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_statcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_spare4CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Item_C_spare3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_spare2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_selnameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_typefindingsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_estimatedCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Item_C_inspectedCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Item_C_notesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_rmdationTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_findings3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_findings2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_findings1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Item_C_priceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents M_SectionComBoBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Item_C_areacodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CmdListFindings As System.Windows.Forms.Button
+    Friend WithEvents CmdListRecomm As System.Windows.Forms.Button
+    Friend WithEvents LineShape4 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape3 As Microsoft.VisualBasic.PowerPacks.LineShape
+End Class

@@ -1,0 +1,56 @@
+Partial Class SysRptDetails
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CmdListNotes As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ItemRadio2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ItemRadio1 As System.Windows.Forms.RadioButton
+    Friend WithEvents ItemRadio4 As System.Windows.Forms.RadioButton
+    Friend WithEvents ItemRadio3 As System.Windows.Forms.RadioButton
+    Friend WithEvents ItemRadio6 As System.Windows.Forms.RadioButton
+    Friend WithEvents ItemRadio5 As System.Windows.Forms.RadioButton
+    Friend WithEvents DetailsDataGridViewEst As System.Windows.Forms.DataGridView
+    Friend WithEvents DetailsBindingSourceEst As System.Windows.Forms.BindingSource
+    Friend WithEvents C_estamt1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_notnote4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_notnote3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_notnote2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_notnote1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShapeContainer3 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShape5 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape6 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents C_escaddressTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_escofficeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_esccompanyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_escphonesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_remarks3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_remarks2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_remarks1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ncompnote3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ncompnote2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ncompnote1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_scompnote3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_scompnote2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_scompnote1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_compnote3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_compnote2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_compnote1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_dtedoneDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents C_costamt5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_costamt4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_costamt3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_costamt2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_costamt1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShapeContainer4 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShape12 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape11 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape10 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape9 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape8 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape7 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents ShapeContainer5 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShape13 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape16 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape15 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape14 As Microsoft.VisualBasic.PowerPacks.LineShape
+End Class
