@@ -29,16 +29,9 @@ Public Class MainMenu
         End If
 
    
-        Dim iCount As Int16
-        ' CodeBase is a URI string. GetDirectoryName drops the file name and turns its slashes
-        ' into backslashes, so the result starts with the "file:\" prefix that the next lines
-        ' remove.
-        v_cCurtAppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
-        iCount = Len(Trim(v_cCurtAppPath))
-        ' Takes the characters from position 7 to the end. For example, "file:\C:\App" has 12
-        ' characters, so Mid(…, 7, 6) returns "C:\App", which later builds paths such as the
-        ' restore file name.
-        v_cCurtAppPath = Mid(v_cCurtAppPath, 7, iCount - 6) '6="file:\" and remove that from path
+        ' CodeBase is a URI string; its local path gives the program's folder on every platform,
+        ' and later builds paths such as the restore file name.
+        v_cCurtAppPath = System.IO.Path.GetDirectoryName(New Uri(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase).LocalPath)
 
         ' Only indexes 1 through 4 are reset here. Index 0 is left as it is.
         v_cThreadRunning(1) = False 'initialize threadrunning

@@ -426,7 +426,7 @@ Public Class SysRptMaster
             MiscUpdate.ShowDialog()
         End Using
         ' Return Key for this Record...
-        lc_GetID = f_ReturnValuesC({9, 1})
+        lc_GetID = f_ReturnValuesC(9, 1)
         ' If the first counter fails, no row has been added yet, so nothing needs to be undone.
         If Mid(lc_GetID, 1, 6) = "NOGOOD" Then
             v_Msg = "Counter not found... Check with administrator..." : v_MsgIcon = 1
@@ -440,7 +440,7 @@ Public Class SysRptMaster
             MiscUpdate.ShowDialog()
         End Using
         ' The second dialog run, with "InvtNo", supplies the value used as the report number.
-        lc_ShopNo = f_ReturnValuesC({9, 1})
+        lc_ShopNo = f_ReturnValuesC(9, 1)
         If Mid(lc_ShopNo, 1, 6) = "NOGOOD" Then
             v_Msg = "Counter not found... Check with administrator..." : v_MsgIcon = 1
             p_GetOkOnly()
