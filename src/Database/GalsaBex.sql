@@ -211,3 +211,19 @@ CREATE TABLE [Master] (
     [c_semailadr] NVARCHAR(75)
 );
 INSERT INTO [SysData] ([c_keyid], [c_storecounter], [c_invtcounter], [c_catcounter], [c_copcounter], [c_shopcounter], [c_shop2counter], [c_upccounter], [c_selnameplus], [c_expiredef], [c_autoexpire], [c_filterdef], [c_sysid01], [c_sysid02], [c_sysid03], [c_sysid04], [c_sysid05], [c_spare01], [c_spare02], [c_spare03], [c_spare04], [c_spare05], [c_spare06], [c_company], [c_addr1], [c_addr2], [c_addr3], [c_phone1], [c_phone2], [c_statelicno], [c_licregno], [c_deftech], [c_defstate], [c_logo], [c_emailid], [c_emailpw], [c_emailport], [c_emailsign], [c_defaults], [c_sslon], [c_extraon1], [c_extraon2], [c_emailadr], [c_stmpsrv]) VALUES ('0001', 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, '3', '', '', '001', '0', 0, 0, 0, '', 0, 0, '', '', '', '', '', '', '', '', '', 'CA', 0, '', '', '25', '', '', 0, 0, 0, '', '');
+-- Type "06": the report fields that the report templates' {c_option} placeholders name (Print Reports, Report Templates).
+INSERT INTO [SelOptions] ([c_keyid], [c_codeid], [c_option], [c_selname], [c_active], [c_typeid], [c_addcode], [c_level]) VALUES
+('600', '000', 'Report Fields', 'Report Fields', 1, '06', 0, '1'),
+('601', '001', 'c_rptno', 'Report Number', 1, '06', 0, '2'),
+('602', '002', 'c_dteworked', 'Inspection Date', 1, '06', 0, '2'),
+('603', '003', 'c_srvaddress', 'Property Address', 1, '06', 0, '2'),
+('604', '004', 'c_bname', 'Ordered By', 1, '06', 0, '2'),
+('605', '005', 'c_oname', 'Owner', 1, '06', 0, '2'),
+('606', '006', 'c_sname', 'Sent To', 1, '06', 0, '2'),
+('607', '007', 'c_techname', 'Inspector', 1, '06', 0, '2'),
+('608', '008', 'c_escrowno', 'Escrow Number', 1, '06', 0, '2'),
+('609', '009', 'c_findings1', 'Findings Box 1', 1, '06', 0, '2'),
+('610', '010', 'c_remarks1', 'Remarks', 1, '06', 0, '2'),
+('611', '011', 'c_estamt1', 'Estimate Amount', 1, '06', 0, '2'),
+('612', '012', 'c_dtedone', 'Date Completed', 1, '06', 0, '2'),
+('613', '013', 'c_compnote1', 'Completion Note', 1, '06', 0, '2');
