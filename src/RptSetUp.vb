@@ -56,9 +56,9 @@ Public Class RptSetUp
     End Sub
 
     Private Sub LoadReport()
-        ' For example, type "07" gives SPCReport_07.rtf under the startup folder's GalsaBex
-        ' subfolder.
-        vp_RptName = "SPCReport_" & Trim(vp_ReportType) & ".rtf"
+        ' For example, type "07" gives JALRATOReport_07.rtf under the startup folder's GalsaBex
+        ' subfolder, the template that Print Reports fills.
+        vp_RptName = "JALRATOReport_" & Trim(vp_ReportType) & ".rtf"
         FormHeader.Text = "Report Form " & Trim(vp_ReportType) & " - " & vp_RptName
         vp_LoadPath1 = Trim(vp_AppStartUpPath) & "\GalsaBex\" & vp_RptName
         vp_SavePath1 = Trim(vp_AppStartUpPath) & "\GalsaBex\" & vp_RptName
@@ -137,7 +137,8 @@ Public Class RptSetUp
 
     Private Sub CmdOpenWord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdOpenWord.Click
         Dim oInfo As New System.Diagnostics.ProcessStartInfo("wordpad.exe")
-        oInfo.Arguments = vp_SavePath1
+        ' Quoted, so that a path with spaces reaches WordPad as one argument.
+        oInfo.Arguments = """" & vp_SavePath1 & """"
         oInfo.Verb = "open"
         System.Diagnostics.Process.Start(oInfo)
         ' A 500 ms interval and a threshold of four ticks put the reload prompt about two seconds
