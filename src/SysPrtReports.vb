@@ -941,10 +941,12 @@ Public Class SysPrtReports
                 Next
                 ' ***** All Values have been captured, then find and replace value...
                 For i3 As Int16 = 0 To 50
-                    ' This Find overload searches the whole text from the start and selects the
-                    ' first case-sensitive match. Each hit is replaced, so the next pass finds the
-                    ' next remaining copy. At most 51 passes are made for each placeholder.
-                    RichTextBox1.Find(vp_case, RichTextBoxFinds.MatchCase)
+                    ' This Find overload searches the whole text from the start for the first
+                    ' case-sensitive match, which is then selected (Mono's Find only returns where
+                    ' it starts). Each hit is replaced, so the next pass finds the next remaining
+                    ' copy. At most 51 passes are made for each placeholder.
+                    Dim vp_at As Integer = RichTextBox1.Find(vp_case, RichTextBoxFinds.MatchCase)
+                    If vp_at >= 0 Then RichTextBox1.Select(vp_at, vp_case.Length)
                     ' The selected text is checked instead of Find's return value. After a miss
                     ' the selection no longer holds the placeholder, so the loop ends.
                     If Trim(RichTextBox1.SelectedText) = vp_case Then
@@ -999,6 +1001,8 @@ Public Class SysPrtReports
         Timer1.Interval = 500
         vp_TimerCall = "1"
         vp_TimerCounter = 0
+        vp_TimerOnOff = True
+        Timer1.Enabled = True
 
     End Sub
 
