@@ -7,6 +7,7 @@ Public Class MainMenu
     ''' </summary>
     Private Sub MainMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'this form is first to be called
+        Call p_SetCheckStateBinding()
         If v_HasLogOn Then 'passed by mdimain logon
         End If
 

@@ -210,6 +210,7 @@ Public Class SelOptions
         ' The key is captured before EndEdit because committing can move the row within the
         ' filtered, possibly reordered view; Find then puts the cursor back on it.
         Dim v_GetCurrentKey As String = C_keyidTextBox.Text
+        p_WriteBindings(Me)
         SelOptionsBindingSource.EndEdit()
         SelOptionsBindingSource.Position = SelOptionsBindingSource.Find("c_keyid", v_GetCurrentKey)
         SelOptionsDataGridView.Refresh()
@@ -313,7 +314,7 @@ Public Class SelOptions
         End If
 
         Try
-            SelOptionsBindingSource.AddNew()
+            p_ShowNewRow(SelOptionsBindingSource, SelOptionsBindingSource.AddNew())
             vp_InputHasChg = False
             vp_AddingNewItem = True
             vp_AddingNewItem2 = True

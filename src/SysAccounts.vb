@@ -224,6 +224,7 @@ Public Class SysAccounts
         ' The key is captured before EndEdit because committing the row can move it within the
         ' sorted or filtered view. Find then locates it again by c_acctno.
         Dim Savec_acctno As String = C_acctnoTextBox.Text
+        p_WriteBindings(Me)
         Me.AddressBindingSource.EndEdit()
         ' A new address added while in lookup mode is handed back in caller slots 5 to 9.
         If vp_NewAdd AndAlso vp_RunType = "L" Then
@@ -284,7 +285,7 @@ Public Class SysAccounts
             ' The boxes are filled after AddNew so that the values land in the new row. Because
             ' vp_InputHasChg is still false at this point, these assignments do not trigger the
             ' Apply check.
-            AddressBindingSource.AddNew()
+            p_ShowNewRow(AddressBindingSource, AddressBindingSource.AddNew())
             C_acctnoTextBox.Text = cAcctNo
             C_acctnameTextBox.Text = ""
             C_addr1TextBox.Text = ""

@@ -284,6 +284,7 @@ Public Class SysCatalog
         ' just edited.
         Dim v_KeyValue As String = C_keyidTextBox.Text
         '' 3----Tell the Binding Source to end the edit..
+        Call p_WriteBindings(Me)
         CatalogBindingSource.EndEdit()
         '' 5-----Set Pointer back to the current Binding Position
         If f_IsStringEmpty(vp_OldDescrip) = False And vp_OldDescrip <> Trim(C_findings1TextBox.Text) Then
@@ -397,7 +398,7 @@ Public Class SysCatalog
         Try
             ' AddNew creates the row and makes it current, so the bound text boxes set below refer
             ' to the new row.
-            CatalogBindingSource.AddNew()
+            Call p_ShowNewRow(CatalogBindingSource, CatalogBindingSource.AddNew())
             C_keyidTextBox.Text = vT_MisscNo
             ' The spare columns get fixed starting values of "na", "0", "0.00" and unchecked.
             C_spare1TextBox.Text = "na"

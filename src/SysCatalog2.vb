@@ -311,6 +311,7 @@ Public Class SysCatalog2
         ' filter have refreshed the view.
         cWhere = Me.C_keyidTextBox.Text
 
+        MonoBinding.p_WriteBindings(Me)
         CatalogBindingSource.EndEdit()     'This is the Flush back to the Grid.. and DataTable Memory.
 
         If ValidationUtilities.f_IsStringEmpty(vp_OldDescrip) = False And vp_OldDescrip <> Trim(Me.C_findings1TextBox.Text) Then
@@ -419,7 +420,7 @@ Public Class SysCatalog2
         Try
             ' AddNew adds an uncommitted row at the current position; the text assignments below
             ' go into that row through the bound controls.
-            Me.CatalogBindingSource.AddNew()
+            MonoBinding.p_ShowNewRow(Me.CatalogBindingSource, Me.CatalogBindingSource.AddNew())
             Me.C_keyidTextBox.Text = cNewNo
             Me.C_spare1TextBox.Text = "na"
             Me.C_spare2TextBox.Text = "0"

@@ -54,6 +54,7 @@ Public Class SysOptions
                 ' Validate followed by EndEdit pushes any value still being typed into the current
                 ' SysData row. Without these, UpdateAll could miss the last edit.
                 Me.Validate()
+                p_WriteBindings(Me)
                 Me.SysDataBindingSource.EndEdit()
                 ' Copies the four check states into the shared v_cWareHouseOpt slots 0 to 3 and
                 ' the expiry text into v_cExpireDays. This happens before UpdateAll, so the
