@@ -418,8 +418,8 @@ Public Class SysCatalog2
 
 
         Try
-            ' AddNew adds an uncommitted row at the current position; the text assignments below
-            ' go into that row through the bound controls.
+            ' AddNew adds an uncommitted row, which p_ShowNewRow makes the current one; the text
+            ' assignments below go into that row through the bound controls.
             MonoBinding.p_ShowNewRow(Me.CatalogBindingSource, Me.CatalogBindingSource.AddNew())
             Me.C_keyidTextBox.Text = cNewNo
             Me.C_spare1TextBox.Text = "na"
