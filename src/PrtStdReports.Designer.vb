@@ -260,7 +260,7 @@ Partial Class PrtStdReports
         '
         'C_logoCheckBox
         '
-        Me.C_logoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SysDataBindingSource, "c_logo", True))
+        Me.C_logoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SysDataBindingSource, "c_logo", True))
         Me.C_logoCheckBox.Location = New System.Drawing.Point(591, 7)
         Me.C_logoCheckBox.Name = "C_logoCheckBox"
         Me.C_logoCheckBox.Size = New System.Drawing.Size(10, 24)
