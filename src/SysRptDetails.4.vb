@@ -76,7 +76,7 @@ Partial Public Class SysRptDetails
         C_findings2CheckBox.Visible = False
         C_findings3CheckBox.Visible = False
         C_findings4CheckBox.Visible = False
-        C_findings4CheckBox.Visible = False
+        C_findings5CheckBox.Visible = False
         C_findings6CheckBox.Visible = False
         C_findings7CheckBox.Visible = False
         C_findings8CheckBox.Visible = False
