@@ -296,6 +296,32 @@ Module Main
         Next
     End Function
     ''**************************************************************************
+    '' Data bindings on Mono: write the values before EndEdit, turn formatting on
+    ''**************************************************************************
+    ''' <summary>
+    ''' Writes the value of every control bound to the binding source into its current row, as
+    ''' EndEdit does on Windows. Mono's EndEdit does not, so values set in code on hidden, disabled
+    ''' or unfocused controls (keys, status codes, looked-up addresses) would not reach the row.
+    ''' </summary>
+    Public Sub p_WriteBoundValues(ByVal f As Form, ByVal bs As BindingSource)
+        For Each b As Binding In f.BindingContext(bs).Bindings
+            b.WriteValue()
+        Next
+    End Sub
+    ''' <summary>
+    ''' Turns formatting on for the data bindings of the control and all its children, as the
+    ''' designer asked with Binding(..., True): Mono's Binding constructor drops that argument, and
+    ''' without it showing a new row's empty (DBNull) columns throws instead of showing blanks.
+    ''' </summary>
+    Public Sub p_FormatBindings(ByVal c As Control)
+        For Each b As Binding In c.DataBindings
+            b.FormattingEnabled = True
+        Next
+        For Each child As Control In c.Controls
+            p_FormatBindings(child)
+        Next
+    End Sub
+    ''**************************************************************************
     '' Progress Bar
     ''**************************************************************************
     Public Sub p_ProGressBar(ByVal pFirstIn As Boolean, ByVal pTitle As String, ByVal pStep As Integer)

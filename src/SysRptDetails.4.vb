@@ -25,6 +25,7 @@ Partial Public Class SysRptDetails
     ''' <remarks>
     ''' </remarks>
     Private Sub Base_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        p_FormatBindings(Me)
 
         ' Index 1 of v_cThreadRunning decides the path. When it is set, the message text and icon
         ' go into v_Msg and v_MsgIcon, p_GetOkOnly is called, and the form closes from inside

@@ -29,6 +29,7 @@ Partial Public Class SysRptDetails
                 ' does UpdateAll write the dataset. Without the first two steps the last edit
                 ' could be left out of the save.
                 Me.Validate()
+                p_WriteBoundValues(Me, Me.MasterBindingSource)
                 Me.MasterBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.GalsaBexDataSet)
                 p_ProGressBar(False, "Reloading Data Tables..............", 2)

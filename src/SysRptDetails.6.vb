@@ -85,6 +85,8 @@ Partial Public Class SysRptDetails
 
             vp_AddMode = True
             Me.DetailsBindingSource.AddNew()
+            ' Mono's AddNew leaves the position where it was; the new row is the last one.
+            Me.DetailsBindingSource.Position = Me.DetailsBindingSource.Count - 1
             f_SetNewKeyIDnow()
 
             Me.Item_C_inspectedCheckBox.CheckState = CheckState.Checked
@@ -130,6 +132,7 @@ Partial Public Class SysRptDetails
     Private Sub CmdApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdApply.Click
 
         ' EndEdit pushes the bound field values into the current row of the Details table.
+        p_WriteBoundValues(Me, Me.DetailsBindingSource)
         Me.DetailsBindingSource.EndEdit()
 
         If vp_AddMode = True Then

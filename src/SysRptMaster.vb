@@ -63,6 +63,7 @@ Public Class SysRptMaster
     ''' They are enabled again only when TrdMergeTables completes.
     ''' </summary>
     Private Sub MyBase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        p_FormatBindings(Me)
         ' ------------------------------------------------------
         ' Check for any processes running... ///
         ' ------------------------------------------------------
@@ -117,6 +118,7 @@ Public Class SysRptMaster
                 Me.Validate()
                 ' Validate and EndEdit push any value still being edited in a bound control into
                 ' its row; without them the last typed change would miss UpdateAll.
+                p_WriteBoundValues(Me, Me.MasterBindingSource)
                 Me.MasterBindingSource.EndEdit()
                 ' (2) Then save changes to data table...
                 Me.TableAdapterManager.UpdateAll(Me.GalsaBexDataSet)
@@ -232,6 +234,7 @@ Public Class SysRptMaster
         lc_keyid = Me.C_keyidTextBox.Text
         ' The key is read before EndEdit so the row can be found again afterwards; EndEdit commits
         ' the bound values into the row.
+        p_WriteBoundValues(Me, Me.MasterBindingSource)
         Me.MasterBindingSource.EndEdit()
         ' ------------------------------------------------------------------
         '   Finalize Data for Detail Line Items...
@@ -451,6 +454,8 @@ Public Class SysRptMaster
             ' Values are set before InputsOnOff(True), while the change flag is still False, so
             ' these assignments do not enable Apply.
             Me.MasterBindingSource.AddNew()
+            ' Mono's AddNew leaves the position where it was; the new row is the last one.
+            Me.MasterBindingSource.Position = Me.MasterBindingSource.Count - 1
             Me.C_keyidTextBox.Text = lc_GetID
             Me.C_rptnoTextBox.Text = lc_ShopNo
             Me.C_dteaddedDateTimePicker.Value = Date.Now
@@ -681,6 +686,7 @@ Public Class SysRptMaster
         ' Get Current ID for this delete...
         vp_ShopNo = Me.C_rptnoTextBox.Text
         ' First, end current edit so last daa is in data table...
+        p_WriteBoundValues(Me, Me.MasterBindingSource)
         Me.MasterBindingSource.EndEdit()
         ' Set Up to Save changes
         CmdsOnOff(False, False, False, False)
