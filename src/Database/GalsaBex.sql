@@ -9,6 +9,17 @@ CREATE TABLE [SelOptions] (
     [c_addcode] BIT,
     [c_level] NCHAR(1)
 );
+-- The option headers the report screens label their check boxes with (type 01 report types,
+-- 02 findings, 03 structures; level 1 code 000 heads each type).
+INSERT INTO [SelOptions] ([c_keyid], [c_codeid], [c_option], [c_selname], [c_active], [c_typeid], [c_addcode], [c_level]) VALUES
+    ('001', '000', 'Report Type', 'Report Type', 1, '01', 0, '1'),
+    ('002', '201', 'Original', 'Original', 1, '01', 0, '2'),
+    ('003', '000', 'Findings', 'Findings', 1, '02', 0, '1'),
+    ('004', '211', 'Subterranean Termites', 'Subterranean Termites', 1, '02', 0, '2'),
+    ('005', '212', 'Fungus / Dryrot', 'Fungus / Dryrot', 1, '02', 0, '2'),
+    ('006', '213', 'Other Findings', 'Other Findings', 1, '02', 0, '2'),
+    ('007', '000', 'Structure', 'Structure', 1, '03', 0, '1'),
+    ('008', '221', 'Main Structure', 'Main Structure', 1, '03', 0, '2');
 CREATE TABLE [Catalog] (
     [c_keyid] NCHAR(15) NOT NULL PRIMARY KEY,
     [c_findings1] NVARCHAR(150),
