@@ -312,14 +312,35 @@ Module Main
     ''' Turns formatting on for the data bindings of the control and all its children, as the
     ''' designer asked with Binding(..., True): Mono's Binding constructor drops that argument, and
     ''' without it showing a new row's empty (DBNull) columns throws instead of showing blanks.
+    ''' Check boxes bound by CheckState to Yes/No columns get the conversion Windows does itself.
     ''' </summary>
     Public Sub p_FormatBindings(ByVal c As Control)
         For Each b As Binding In c.DataBindings
             b.FormattingEnabled = True
+            If b.PropertyName = "CheckState" Then
+                AddHandler b.Format, AddressOf p_CheckStateFormat
+                AddHandler b.Parse, AddressOf p_CheckStateParse
+            End If
         Next
         For Each child As Control In c.Controls
             p_FormatBindings(child)
         Next
+    End Sub
+    Private Sub p_CheckStateFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is Boolean Then
+            e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+        ElseIf IsDBNull(e.Value) Then
+            e.Value = CheckState.Indeterminate
+        End If
+    End Sub
+    Private Sub p_CheckStateParse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is CheckState Then
+            If CType(e.Value, CheckState) = CheckState.Indeterminate Then
+                e.Value = DBNull.Value
+            Else
+                e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
+            End If
+        End If
     End Sub
     ''**************************************************************************
     '' Progress Bar
