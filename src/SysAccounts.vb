@@ -51,6 +51,7 @@ Public Class SysAccounts
     End Sub
 
     Private Sub MyBase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        p_FormatBindings(Me)
 
         ' Another load is still marked as running in slot 1, so the form refuses to open rather
         ' than start a second load.
