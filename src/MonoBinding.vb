@@ -4,7 +4,7 @@ Imports System.Globalization
 ''' <summary>
 ''' Fills three gaps between the .NET data binding the forms were written for and Mono's, on which
 ''' the program runs here. MainMenu registers the check box conversion once at start; the forms call
-''' the other two around AddNew and EndEdit.
+''' the others on loading and around AddNew and EndEdit.
 ''' </summary>
 Public Module MonoBinding
 
@@ -17,20 +17,17 @@ Public Module MonoBinding
     End Sub
 
     ''' <summary>
-    ''' Writes the text of every bound control of the form into the current row of its binding.
-    ''' .NET's BindingSource.EndEdit does this itself; Mono's leaves out the values a form sets from
-    ''' code (the new key, type code and defaults after AddNew), so the row keeps them empty. A value
-    ''' that does not fit its column is left out, as .NET leaves it out of a formatted binding.
+    ''' Writes the value of every control bound to the binding source into its current row, as
+    ''' .NET's BindingSource.EndEdit does itself; Mono's leaves out the values a form sets from code
+    ''' (new keys, type and status codes, defaults, looked-up addresses), so the row keeps them empty.
+    ''' A value that does not fit its column is left out, as .NET leaves it out of a formatted binding.
     ''' </summary>
-    Public Sub p_WriteBindings(ByVal pControl As Control)
-        For Each c As Control In pControl.Controls
-            For Each b As Binding In c.DataBindings
-                Try
-                    b.WriteValue()
-                Catch ex As Exception
-                End Try
-            Next
-            p_WriteBindings(c)
+    Public Sub p_WriteBoundValues(ByVal f As Form, ByVal bs As BindingSource)
+        For Each b As Binding In f.BindingContext(bs).Bindings
+            Try
+                b.WriteValue()
+            Catch ex As Exception
+            End Try
         Next
     End Sub
 
@@ -45,6 +42,41 @@ Public Module MonoBinding
             If vCol.DataType Is GetType(Boolean) AndAlso vRow.IsNull(vCol) Then vRow(vCol) = False
         Next
         pSource.Position = pSource.IndexOf(pNewRow)
+    End Sub
+
+    ''' <summary>
+    ''' Turns formatting on for the data bindings of the control and all its children, as the
+    ''' designer asked with Binding(..., True): Mono's Binding constructor drops that argument, and
+    ''' without it showing a new row's empty (DBNull) columns throws instead of showing blanks.
+    ''' Check boxes bound by CheckState to Yes/No columns get the conversion Windows does itself.
+    ''' </summary>
+    Public Sub p_FormatBindings(ByVal c As Control)
+        For Each b As Binding In c.DataBindings
+            b.FormattingEnabled = True
+            If b.PropertyName = "CheckState" Then
+                AddHandler b.Format, AddressOf p_CheckStateFormat
+                AddHandler b.Parse, AddressOf p_CheckStateParse
+            End If
+        Next
+        For Each child As Control In c.Controls
+            p_FormatBindings(child)
+        Next
+    End Sub
+    Private Sub p_CheckStateFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is Boolean Then
+            e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+        ElseIf IsDBNull(e.Value) Then
+            e.Value = CheckState.Indeterminate
+        End If
+    End Sub
+    Private Sub p_CheckStateParse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is CheckState Then
+            If CType(e.Value, CheckState) = CheckState.Indeterminate Then
+                e.Value = DBNull.Value
+            Else
+                e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
+            End If
+        End If
     End Sub
 
 End Module

@@ -210,7 +210,7 @@ Public Class SelOptions
         ' The key is captured before EndEdit because committing can move the row within the
         ' filtered, possibly reordered view; Find then puts the cursor back on it.
         Dim v_GetCurrentKey As String = C_keyidTextBox.Text
-        p_WriteBindings(Me)
+        p_WriteBoundValues(Me, Me.SelOptionsBindingSource)
         SelOptionsBindingSource.EndEdit()
         SelOptionsBindingSource.Position = SelOptionsBindingSource.Find("c_keyid", v_GetCurrentKey)
         SelOptionsDataGridView.Refresh()

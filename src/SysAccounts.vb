@@ -51,6 +51,7 @@ Public Class SysAccounts
     End Sub
 
     Private Sub MyBase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        p_FormatBindings(Me)
 
         ' Another load is still marked as running in slot 1, so the form refuses to open rather
         ' than start a second load.
@@ -224,7 +225,7 @@ Public Class SysAccounts
         ' The key is captured before EndEdit because committing the row can move it within the
         ' sorted or filtered view. Find then locates it again by c_acctno.
         Dim Savec_acctno As String = C_acctnoTextBox.Text
-        p_WriteBindings(Me)
+        p_WriteBoundValues(Me, Me.AddressBindingSource)
         Me.AddressBindingSource.EndEdit()
         ' A new address added while in lookup mode is handed back in caller slots 5 to 9.
         If vp_NewAdd AndAlso vp_RunType = "L" Then

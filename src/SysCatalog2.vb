@@ -311,7 +311,7 @@ Public Class SysCatalog2
         ' filter have refreshed the view.
         cWhere = Me.C_keyidTextBox.Text
 
-        MonoBinding.p_WriteBindings(Me)
+        p_WriteBoundValues(Me, Me.CatalogBindingSource)
         CatalogBindingSource.EndEdit()     'This is the Flush back to the Grid.. and DataTable Memory.
 
         If ValidationUtilities.f_IsStringEmpty(vp_OldDescrip) = False And vp_OldDescrip <> Trim(Me.C_findings1TextBox.Text) Then
@@ -420,7 +420,7 @@ Public Class SysCatalog2
         Try
             ' AddNew adds an uncommitted row, which p_ShowNewRow makes the current one; the text
             ' assignments below go into that row through the bound controls.
-            MonoBinding.p_ShowNewRow(Me.CatalogBindingSource, Me.CatalogBindingSource.AddNew())
+            p_ShowNewRow(Me.CatalogBindingSource, Me.CatalogBindingSource.AddNew())
             Me.C_keyidTextBox.Text = cNewNo
             Me.C_spare1TextBox.Text = "na"
             Me.C_spare2TextBox.Text = "0"

@@ -84,7 +84,7 @@ Partial Public Class SysRptDetails
         Try
 
             vp_AddMode = True
-            Me.DetailsBindingSource.AddNew()
+            p_ShowNewRow(Me.DetailsBindingSource, Me.DetailsBindingSource.AddNew())
             f_SetNewKeyIDnow()
 
             Me.Item_C_inspectedCheckBox.CheckState = CheckState.Checked
@@ -130,6 +130,7 @@ Partial Public Class SysRptDetails
     Private Sub CmdApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdApply.Click
 
         ' EndEdit pushes the bound field values into the current row of the Details table.
+        p_WriteBoundValues(Me, Me.DetailsBindingSource)
         Me.DetailsBindingSource.EndEdit()
 
         If vp_AddMode = True Then

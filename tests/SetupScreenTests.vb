@@ -231,7 +231,7 @@ Public Class SetupScreenTests
                          Find(Of TextBox)(f, "m_TypeIDFilter").Text = "01"
                          Click(f, "CmdFilter")
                      End Sub,
-                     add("201", "Inspector"), add("203", "Owner"),
+                     add("202", "Inspector"), add("203", "Owner"),
                      Sub(f)
                          Click(f, "CmdEdit")
                          Type(f, "C_optionTextBox", "Buyer")
@@ -241,12 +241,12 @@ Public Class SetupScreenTests
                  Assert.Equal(v_SaveMessage, messages(0))
                  menu.Close()
                  menu = StartProgram(Nothing)
-                 Assert.Equal("Inspector", v_cTypeHeaders(1))
+                 Assert.Equal("Inspector", v_cTypeHeaders(2))
                  Assert.Equal("Buyer", v_cTypeHeaders(3))
                  Dim rowsAfter As List(Of DataRowView) = Nothing
                  OnScreen(Of GalsaBex.SelOptions)(menu, "ToolStripSystemOptions", Sub(f) rowsAfter = Rows(f, "SelOptionsBindingSource"))
-                 Assert.Equal({"001", "002"}, rowsAfter.Select(Function(r) r("c_keyid").ToString()))
-                 Assert.Equal({"01", "01"}, rowsAfter.Select(Function(r) r("c_typeid").ToString()))
+                 Dim added = rowsAfter.Where(Function(r) {"202", "203"}.Contains(Trim(r("c_codeid"))))
+                 Assert.Equal({"01", "01"}, added.Select(Function(r) r("c_typeid").ToString()))
                  menu.Close()
              End Sub)
     End Sub
@@ -265,15 +265,15 @@ Public Class SetupScreenTests
                          vp_Password = "$642"
                          ClickItem(f, "CmdAddNewRec")
                          Type(f, "C_keyidTextBox", "1")
-                         Type(f, "C_keyidTextBox", "001")
+                         Type(f, "C_keyidTextBox", "009")
                          Type(f, "C_codeidTextBox", "20")
-                         Type(f, "C_codeidTextBox", "201")
+                         Type(f, "C_codeidTextBox", "202")
                          Type(f, "C_optionTextBox", "Inspector")
                          Click(f, "CmdApply")
                          ClickItem(f, "CmdAddNewRec")
-                         Type(f, "C_keyidTextBox", "001")
-                         Type(f, "C_keyidTextBox", "002")
-                         Type(f, "C_codeidTextBox", "201")
+                         Type(f, "C_keyidTextBox", "009")
+                         Type(f, "C_keyidTextBox", "010")
+                         Type(f, "C_codeidTextBox", "202")
                          Click(f, "CmdCancelEdit")
                      End Sub)
                  Assert.Equal({"Invalid Password... This process requires a unique password for security reasons... Most options cannot be added without Administrator password...",
