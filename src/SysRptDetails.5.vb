@@ -105,6 +105,12 @@ Partial Public Class SysRptDetails
     ''' </summary>
     Private Sub AnyTabPage_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabMaster.Enter, TabFindings.Enter, TabEstimate.Enter, TabComplete.Enter, TabDiagram.Enter
         If vp_IsTabLoading <> True Then
+            ' Mono fires a page's Enter again each time the focus moves to a control within it,
+            ' which would undo what the page set up (add or edit mode, the focused box); Windows
+            ' fires it once as the page is entered, so a repeat for the same page is ignored.
+            Static EnteredTab As Object = Nothing
+            If sender Is EnteredTab Then Return
+            EnteredTab = sender
             Dim Tab As TabPage
             Dim TabName As String
             Tab = CType(sender, System.Windows.Forms.TabPage)

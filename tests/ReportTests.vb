@@ -254,6 +254,58 @@ Public Class ReportTests
              End Sub)
     End Sub
 
+    ''' <summary>Adds a findings line: area code and price typed, its texts from the catalog lookups, Apply.</summary>
+    Private Shared Sub AddFindingsLine(ByVal d As Form, ByVal areaCode As String)
+        Click(d, "CmdAddNewRec")
+        Type(d, "Item_C_areacodeTextBox", areaCode)
+        Type(d, "Item_C_priceTextBox", "25.00")
+        Open(Of GalsaBex.LookUpFindings)(d, "CmdListFindings", Sub(l) PickFirst(l, "CatalogDataGridView", "CmdApply"))
+        Type(d, "Item_C_findings2TextBox", "Garage " & areaCode)
+        Open(Of GalsaBex.LookUpNotes)(d, "CmdListRecomm", Sub(l) PickFirst(l, "CatalogDataGridView", "CmdApply"))
+        Open(Of GalsaBex.LookUpNotes)(d, "CmdListNotes", Sub(l) PickFirst(l, "CatalogDataGridView", "CmdApply"))
+        Click(d, "CmdApply")
+    End Sub
+
+    <Fact>
+    Public Sub FindingsTabAddsAndEditsLinesFromTheCatalogLookupsAndSaveAllWritesThem()
+        FreshDatabases()
+        Sql("INSERT INTO Catalog (c_keyid, c_findings1, c_findings2, c_rmdation, c_typecode) VALUES " &
+            "('000000000000001', 'Subterranean termites', 'See diagram', '', 'F'), ('000000000000002', '', '', 'Treat the soil', 'R'), " &
+            "('000000000000003', '', '', 'Owner was told', 'N')")
+        OnUi(Sub()
+                 WithNewReport(Sub(d)
+                                   For Each field As String In {"C_srvcityTextBox", "C_srvstateTextBox", "C_srvzipTextBox", "C_technameTextBox", "C_pdescrip1TextBox", "C_tag1TextBox",
+                                                                "C_baddr1TextBox", "C_baddr2TextBox", "C_onameTextBox", "C_oaddr1TextBox", "C_oaddr2TextBox",
+                                                                "C_snameTextBox", "C_saddr1TextBox", "C_saddr2TextBox"}
+                                       Type(d, field, "X")
+                                   Next
+                                   Click(d, "C_findings1CheckBox")
+                                   ShowTab(d, "TabFindings")
+                                   AddFindingsLine(d, "1A")
+                                   AddFindingsLine(d, "2B")
+                                   ' A double-click on the first line's row header edits that line.
+                                   Dim grid As DataGridView = Find(Of DataGridView)(d, "DetailsDataGridView")
+                                   grid.CurrentCell = grid.Rows(0).Cells(0)
+                                   GetType(DataGridView).GetMethod("OnRowHeaderMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid,
+                                       {New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+                                   Type(d, "Item_C_areacodeTextBox", "1C")
+                                   Click(d, "CmdApply")
+                                   ' An empty area code is refused when the box is left.
+                                   Click(d, "CmdAddNewRec")
+                                   Assert.Equal({"Invalid Input - Must be at least 2 characters like 1A, 2A,1B etc..."}, Answering(Sub() Type(d, "Item_C_priceTextBox", "5")))
+                                   Click(d, "CmdCancelEdit")
+                                   ShowTab(d, "TabMaster")
+                                   Assert.Equal(v_SaveMessage, Answering(Sub() ClickTool(d, "CmdSaveAll")).Single())
+                                   WaitFor(Loaded(d))
+                               End Sub)
+                 Dim lines As DataRow() = Sql("SELECT * FROM Details ORDER BY c_keyid")
+                 Assert.Equal({"000000010001", "000000010002"}, lines.Select(Function(r) CStr(r("c_keyid"))))
+                 Assert.Equal({"1C", "2B"}, lines.Select(Function(r) CStr(r("c_areacode"))))
+                 Assert.Equal({"Subterranean termites", "Garage 1A", "See diagram", "Treat the soil", "Owner was told", "00000001"},
+                              {"c_findings1", "c_findings2", "c_findings3", "c_rmdation", "c_notes", "c_rptno"}.Select(Function(c) CStr(lines(0)(c))))
+             End Sub)
+    End Sub
+
     <Fact>
     Public Sub EmptyRequiredFieldKeepsSaveAllOffUntilFilled()
         FreshDatabases()
