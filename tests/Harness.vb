@@ -115,6 +115,16 @@ Public Module Harness
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Clicks an item of the form's menus or tool strips, found by its name, as a user would.</summary>
+    Public Sub ClickItem(ByVal f As Control, ByVal name As String)
+        Dim item As ToolStripItem = AllControls(f).OfType(Of ToolStrip)().SelectMany(Function(s) Items(s.Items)).First(Function(i) i.Name = name)
+        If item.Enabled Then item.PerformClick()
+    End Sub
+
+    Private Function Items(ByVal list As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return list.Cast(Of ToolStripItem)().SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem, Items(CType(i, ToolStripDropDownItem).DropDownItems), {})))
+    End Function
+
     Private Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function

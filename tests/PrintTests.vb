@@ -61,19 +61,6 @@ Public Class PrintTests
         End Using
     End Function
 
-    ''' <summary>Clicks an item of the form's tool strips or menus, found by its name.</summary>
-    Private Shared Sub ClickItem(ByVal f As Control, ByVal name As String)
-        Strips(f).SelectMany(Function(s) Items(s.Items)).First(Function(i) i.Name = name).PerformClick()
-    End Sub
-
-    Private Shared Function Items(ByVal list As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        Return list.Cast(Of ToolStripItem)().SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem, Items(CType(i, ToolStripDropDownItem).DropDownItems), {})))
-    End Function
-
-    Private Shared Function Strips(ByVal c As Control) As IEnumerable(Of ToolStrip)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is ToolStrip, {CType(x, ToolStrip)}, Strips(x)))
-    End Function
-
     Private Shared Function LastHostCall() As String
         Return File.ReadAllLines(Environment.GetEnvironmentVariable("HOSTS_LOG")).Last()
     End Function

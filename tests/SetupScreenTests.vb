@@ -40,12 +40,6 @@ Public Class SetupScreenTests
 
     Private Shared vp_Password As String = "$642"
 
-    ''' <summary>Clicks a tool strip button (Add, Delete, Save All, Refresh) of the screen.</summary>
-    Private Shared Sub ClickItem(ByVal f As Form, ByVal name As String)
-        Dim item As ToolStripItem = f.Controls.OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)()).First(Function(x) x.Name = name)
-        If item.Enabled Then item.PerformClick()
-    End Sub
-
     ''' <summary>Types into the box and leaves it, as a user tabbing on does.</summary>
     Private Shared Sub Type(ByVal f As Form, ByVal name As String, ByVal text As String)
         Dim box As Control = f.Controls.Find(name, True).First()

@@ -34,15 +34,6 @@ Public Class UtilityTests
         Return menu
     End Function
 
-    ''' <summary>Clicks an item (menu item or tool strip button) of the named strip, as a user would.</summary>
-    Private Shared Sub ClickItem(ByVal f As Control, ByVal strip As String, ByVal item As String)
-        Dim level As IEnumerable(Of ToolStripItem) = Find(Of ToolStrip)(f, strip).Items.Cast(Of ToolStripItem)()
-        Do Until level.Any(Function(i) i.Name = item) OrElse Not level.Any()
-            level = level.OfType(Of ToolStripDropDownItem)().SelectMany(Function(d) d.DropDownItems.Cast(Of ToolStripItem)()).ToList()
-        Loop
-        level.First(Function(i) i.Name = item).PerformClick()
-    End Sub
-
     Private Shared Sub AddAddress(ByVal acctNo As String)
         Dim ds As New GalsaBex.GalsaBexDataSet
         ds.Address.Rows.Add(acctNo, "Added " & acctNo, "9 Late St", "Ogdenville")
@@ -54,10 +45,10 @@ Public Class UtilityTests
         OnUi(Sub()
                  Dim menu As GalsaBex.MainMenu = StartWithEntries()
                  Using answerer As New DialogAnswerer(Function(f) False)
-                     ClickItem(menu, "MenuStripMain", "ToolStripSysUtilityBackup")
+                     ClickItem(menu, "ToolStripSysUtilityBackup")
                      Assert.Equal(File.ReadAllBytes(Db("")), File.ReadAllBytes(Db("001")))
                      File.Move(Db(""), Db("Held"))
-                     ClickItem(menu, "MenuStripMain", "ToolStripSysUtilityBackup")
+                     ClickItem(menu, "ToolStripSysUtilityBackup")
                      File.Move(Db("Held"), Db(""))
                      Assert.Equal(4, answerer.Messages.Count)
                      Assert.Equal("A backup copy of the Database GalsaBex has completed...", answerer.Messages(1))
@@ -82,13 +73,13 @@ Public Class UtilityTests
                                                           End If
                                                           Return False
                                                       End Function)
-                     ClickItem(menu, "MenuStripMain", "ToolStripSysUtilityBackup")
+                     ClickItem(menu, "ToolStripSysUtilityBackup")
                      Dim ds As New GalsaBex.GalsaBexDataSet
                      ds.Catalog.Rows.Add("000000000000003", "Added later", "", "", "F")
                      Call New CatalogTableAdapter().Update(ds.Catalog)
-                     ClickItem(menu, "MenuStripMain", "ToolStripSysUtilityRestore")
+                     ClickItem(menu, "ToolStripSysUtilityRestore")
                      Assert.Equal("The Database GalsaBex has been restored...", answerer.Messages.Last())
-                     ClickItem(menu, "MenuStripMain", "ToolStripFileFindingsSetup")
+                     ClickItem(menu, "ToolStripFileFindingsSetup")
                  End Using
                  Assert.Equal("of 2", shown)
                  menu.Close()
@@ -111,14 +102,14 @@ Public Class UtilityTests
                                                           End If
                                                           Return False
                                                       End Function)
-                     ClickItem(menu, "MenuStripMain", "ToolStripSysUtilityRestore")
+                     ClickItem(menu, "ToolStripSysUtilityRestore")
                      Assert.Equal(2, New AddressTableAdapter().GetData().Count)
                      choice = "Yes"
-                     ClickItem(menu, "MenuStripMain", "ToolStripSysUtilityRestore")
+                     ClickItem(menu, "ToolStripSysUtilityRestore")
                      Assert.Equal(3, New AddressTableAdapter().GetData().Count)
                      File.Delete(Db("001"))
                      File.Delete(Db("002"))
-                     ClickItem(menu, "MenuStripMain", "ToolStripSysUtilityRestore")
+                     ClickItem(menu, "ToolStripSysUtilityRestore")
                      Assert.Equal(3, New AddressTableAdapter().GetData().Count)
                      Assert.Equal("A problem prevented a restore, a Backup file may not exist...", answerer.Messages.Last())
                  End Using
@@ -138,13 +129,13 @@ Public Class UtilityTests
                                                           Using confirm As New DialogAnswerer(Function(m) False)
                                                               Click(f, "m_Address")
                                                               Click(f, "m_ReportsWDO")
-                                                              ClickItem(f, "BaseBindingNavigator", "CmdDeleteRec")
-                                                              ClickItem(f, "BaseBindingNavigator", "CmdSaveAll")
+                                                              ClickItem(f, "CmdDeleteRec")
+                                                              ClickItem(f, "CmdSaveAll")
                                                           End Using
                                                           f.Close()
                                                           Return True
                                                       End Function)
-                     ClickItem(menu, "MenuStripMain", "ToolStripSysUtilityEmpty")
+                     ClickItem(menu, "ToolStripSysUtilityEmpty")
                      Assert.Equal("A backup copy of the Database GalsaBex has completed...", answerer.Messages(1))
                  End Using
                  Assert.Equal({CByte(1)}, File.ReadAllBytes(Db("001")))
