@@ -33,8 +33,9 @@ Public Module MonoBinding
 
     ''' <summary>
     ''' Makes the row just added by AddNew the current one, as .NET's BindingSource.AddNew does; Mono's
-    ''' leaves the position on the old row. Its empty yes/no fields start unticked first, because
-    ''' Mono cannot show an empty value in a bound check box.
+    ''' leaves the position on the old row, and when the list was empty its controls keep the old
+    ''' row's values, so they are read again from the new row. Its empty yes/no fields start
+    ''' unticked first, because Mono cannot show an empty value in a bound check box.
     ''' </summary>
     Public Sub p_ShowNewRow(ByVal pSource As BindingSource, ByVal pNewRow As Object)
         Dim vRow As DataRow = CType(pNewRow, DataRowView).Row
@@ -42,6 +43,9 @@ Public Module MonoBinding
             If vCol.DataType Is GetType(Boolean) AndAlso vRow.IsNull(vCol) Then vRow(vCol) = False
         Next
         pSource.Position = pSource.IndexOf(pNewRow)
+        For Each b As Binding In pSource.CurrencyManager.Bindings
+            b.ReadValue()
+        Next
     End Sub
 
     ''' <summary>

@@ -20,7 +20,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Friend MustOverride Sub Draw(ByVal g As Graphics, ByVal color As Color)
 
         Protected Sub Invalidate()
-            If _parent IsNot Nothing Then _parent.Invalidate()
+            If _parent IsNot Nothing Then _parent.Redraw()
         End Sub
     End Class
 
@@ -94,19 +94,20 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As Shape)
             MyBase.InsertItem(index, item)
             item._parent = _owner
-            _owner.Invalidate()
+            _owner.Redraw()
         End Sub
 
         Protected Overrides Sub RemoveItem(ByVal index As Integer)
             Dim item As Shape = Me(index)
             MyBase.RemoveItem(index)
             item._parent = Nothing
-            _owner.Invalidate()
+            _owner.Redraw()
         End Sub
     End Class
 
-    ''' <summary>A container control that holds other controls like a panel and draws its shapes,
-    ''' in its fore colour, beneath them.</summary>
+    ''' <summary>A container control that holds other controls like a panel and draws its shapes, in its
+    ''' fore colour, beneath every control of its parent. While it holds no control it stays hidden and
+    ''' draws them on its parent, so that it covers none of the parent's other controls.</summary>
     Public Class ShapeContainer
         Inherits Panel
 
@@ -115,6 +116,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Public Sub New()
             _shapes = New ShapeCollection(Me)
             SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
+            Visible = False
         End Sub
 
         Public ReadOnly Property Shapes() As ShapeCollection
@@ -123,10 +125,36 @@ Namespace Microsoft.VisualBasic.PowerPacks
             End Get
         End Property
 
+        Friend Sub Redraw()
+            Invalidate()
+            If Parent IsNot Nothing Then Parent.Invalidate(Bounds)
+        End Sub
+
+        Protected Overrides Sub OnControlAdded(ByVal e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            Visible = True
+        End Sub
+
+        Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent IsNot Nothing Then AddHandler Parent.Paint, AddressOf ParentPaint
+        End Sub
+
+        Private Sub ParentPaint(ByVal sender As Object, ByVal e As PaintEventArgs)
+            If sender Is Parent AndAlso Not Visible Then
+                e.Graphics.TranslateTransform(Left, Top)
+                DrawShapes(e.Graphics)
+            End If
+        End Sub
+
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
+            DrawShapes(e.Graphics)
+        End Sub
+
+        Private Sub DrawShapes(ByVal g As Graphics)
             For Each s As Shape In _shapes
-                s.Draw(e.Graphics, ForeColor)
+                s.Draw(g, ForeColor)
             Next
         End Sub
     End Class

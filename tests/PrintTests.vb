@@ -246,7 +246,7 @@ Public Class PrintTests
         Dim template As String = Path.Combine(AppFolder, "GalsaBex", "JALRATOReport_01.rtf")
         Dim original As String = File.ReadAllText(template)
         Dim header As String = "", saved As String = "", wordPad As String = "", printed As String = ""
-        Dim messages As New List(Of String)
+        Dim messages As New List(Of String), marginsNoteBottom As Integer, insertTop As Integer
         Try
             OnUi(Sub()
                      Dim menu As GalsaBex.MainMenu = StartWithReport()
@@ -256,6 +256,8 @@ Public Class PrintTests
                                                               Dim box As RichTextBox = Find(Of RichTextBox)(f, "RichTextBox1")
                                                               If stage = 0 Then
                                                                   header = Find(Of Control)(f, "FormHeader").Text
+                                                                  marginsNoteBottom = Find(Of Label)(f, "Label3").Bottom
+                                                                  insertTop = Find(Of Button)(f, "CmdInsert").Top
                                                                   ' A new line after the Inspector line, the Escrow Number row picked, Insert, then Save.
                                                                   box.Select(box.Text.IndexOf("{c_techname}") + "{c_techname}".Length, 0)
                                                                   box.SelectedText = vbLf & "Escrow: "
@@ -290,6 +292,8 @@ Public Class PrintTests
             File.WriteAllText(template, original)
         End Try
         Assert.Equal("Report Form 01 - JALRATOReport_01.rtf", header)
+        ' The margins note leaves the Insert button free to be clicked.
+        Assert.True(marginsNoteBottom <= insertTop, "Label3 covers Insert")
         Assert.StartsWith("You have selected to Save this Report Form - JALRATOReport_01.rtf...", messages(0))
         Assert.Contains("Escrow: \{c_escrowno\}", saved)
         Assert.StartsWith("wordpad ", wordPad)

@@ -101,6 +101,14 @@ Public Class SetupScreenTests
                                                                    Find(Of RadioButton)(f, "mManufactureRadio").Checked = True
                                                                    Click(f, "mManufactureRadio")
                                                                End Sub
+                 ' A finding shown in Findings Setup first: its text must not reach the recommendations and notes.
+                 OnScreen(Of GalsaBex.SysCatalog2)(menu, "ToolStripFileFindingsSetup",
+                     Sub(f)
+                         ClickItem(f, "CmdAddNewRec")
+                         Type(f, "C_findings1TextBox", "Termites")
+                         Type(f, "C_findings2TextBox", "attic")
+                         Click(f, "CmdApply")
+                     End Sub, Sub(f) ClickItem(f, "CmdSaveAll"))
                  OnScreen(Of GalsaBex.SysCatalog)(menu, "ToolStripFileNotesSetup",
                      add("Replace the sill plate"), add("Treat with borate"),
                      Sub(f)
@@ -115,9 +123,10 @@ Public Class SetupScreenTests
                      notes, Sub(f) remarks = Rows(f, "CatalogBindingSource"))
                  Assert.Equal({"Replace the sill plate", "Treat the attic with borate"}, recommendations.Select(Function(r) r("c_rmdation").ToString()))
                  Assert.Equal({"R", "R"}, recommendations.Select(Function(r) r("c_typecode").ToString()))
-                 Assert.Equal({"000000000000000", "000000000000001"}, recommendations.Select(Function(r) r("c_keyid").ToString()))
+                 Assert.Equal({"000000000000001", "000000000000002"}, recommendations.Select(Function(r) r("c_keyid").ToString()))
                  Assert.Equal({"Owner was present"}, remarks.Select(Function(r) r("c_rmdation").ToString()))
                  Assert.Equal({"N"}, remarks.Select(Function(r) r("c_typecode").ToString()))
+                 Assert.Equal({"", "", ""}, recommendations.Concat(remarks).Select(Function(r) r("c_findings1").ToString()))
                  menu.Close()
              End Sub)
     End Sub
