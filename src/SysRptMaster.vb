@@ -577,6 +577,9 @@ Public Class SysRptMaster
             SysRptDetails.TopLevel = True
             SysRptDetails.ShowDialog()
         End Using
+        ' The report screen saves through its own data set, so the list reloads the report from
+        ' disk; its old copy would otherwise be written back over those edits by the next Save All.
+        CmdRefresh_Click(sender, e)
     End Sub
     ''' <summary>
     ''' Opens the print screen modally for the current report number, without trimming.

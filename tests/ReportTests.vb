@@ -169,8 +169,27 @@ Public Class ReportTests
         OnUi(Sub()
                  WithReports(Sub(f)
                                  AddReport(f, "3 Pine Lane")
-                                 AddDetailsLine("00000001", "000000010001")
+                                 ' Edited in the report screen first: closing must keep what it saved.
                                  Click(f, "CmdEdit")
+                                 Open(Of GalsaBex.SysRptDetails)(f, "CmdEditRpt", Sub(d)
+                                                                                      WaitFor(Loaded(d))
+                                                                                      For Each field As String In {"C_srvstateTextBox", "C_srvzipTextBox", "C_pdescrip1TextBox", "C_tag1TextBox", "C_baddr1TextBox",
+                                                                                                                   "C_baddr2TextBox", "C_oaddr1TextBox", "C_oaddr2TextBox", "C_snameTextBox", "C_saddr1TextBox", "C_saddr2TextBox"}
+                                                                                          Type(d, field, "X")
+                                                                                      Next
+                                                                                      Click(d, "C_findings2CheckBox")
+                                                                                      Type(d, "C_onameTextBox", "Olga Owner")
+                                                                                      Type(d, "C_technameTextBox", "Tom Tech")
+                                                                                      Type(d, "C_srvcityTextBox", "Springfield")
+                                                                                      Answering(Sub() ClickTool(d, "CmdSaveAll"))
+                                                                                      WaitFor(Loaded(d))
+                                                                                  End Sub)
+                                 AddDetailsLine("00000001", "000000010001")
+                                 ' The list may reload the report first; then it is selected again.
+                                 If Not Find(Of Button)(f, "CmdClearList").Enabled Then
+                                     WaitFor(Loaded(f))
+                                     Click(f, "CmdEdit")
+                                 End If
                                  Assert.StartsWith("This will Close this Report", Answering(Sub() Click(f, "CmdClearList")).Single())
                                  WaitFor(Function() Find(Of ToolStrip)(f, "BaseBindingNavigator").Items("CmdSaveAll").Enabled)
                                  Answering(Sub() ClickTool(f, "CmdSaveAll"))
@@ -178,6 +197,7 @@ Public Class ReportTests
                                  Assert.Equal(0, Find(Of DataGridView)(f, "MasterDataGridView").Rows.Count)
                              End Sub)
                  Assert.Equal("C", Sql("SELECT c_statcode FROM Master").Single()(0))
+                 Assert.Equal({"Springfield", "Tom Tech", "Olga Owner"}, Sql("SELECT c_srvcity, c_techname, c_oname FROM Master").Single().ItemArray)
                  Assert.Equal("C", Sql("SELECT c_statcode FROM Details").Single()(0))
                  WithReports(Sub(f)
                                  Assert.Equal("Closed Reports History File", Find(Of Label)(f, "FormHeader").Text)
@@ -190,6 +210,7 @@ Public Class ReportTests
                                  WaitFor(Loaded(f))
                              End Sub, "MainHistoryBtn")
                  Assert.Equal("O", Sql("SELECT c_statcode FROM Master").Single()(0))
+                 Assert.Equal({"Springfield", "Tom Tech", "Olga Owner"}, Sql("SELECT c_srvcity, c_techname, c_oname FROM Master").Single().ItemArray)
                  Assert.Equal("O", Sql("SELECT c_statcode FROM Details").Single()(0))
              End Sub)
     End Sub
