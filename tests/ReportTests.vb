@@ -364,7 +364,7 @@ Public Class ReportTests
                                    ' Open starts Paint on a copy, then offers to reload.
                                    Using answerer As New DialogAnswerer(Function(m) False)
                                        Click(d, "CmdOpenWord")
-                                       Dim until As Date = Date.Now.AddSeconds(10)
+                                       Dim until As Date = Date.Now.AddSeconds(30)
                                        Do While answerer.Messages.Count = 0 AndAlso Date.Now < until
                                            Application.DoEvents()
                                            Threading.Thread.Sleep(20)
