@@ -142,8 +142,11 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Private Sub ParentPaint(ByVal sender As Object, ByVal e As PaintEventArgs)
             If sender Is Parent AndAlso Not Visible Then
+                ' Shifted to the container's place for its lines only; the parent's other painting is left as it was.
+                Dim state As Drawing2D.GraphicsState = e.Graphics.Save()
                 e.Graphics.TranslateTransform(Left, Top)
                 DrawShapes(e.Graphics)
+                e.Graphics.Restore(state)
             End If
         End Sub
 
