@@ -54,7 +54,7 @@ Public Class EULA
     Private Sub pp_sysMemoryTest()
         v_IsMemoryOverLimit = False
 
-        Dim lngMem As Integer
+        Dim lngMem As Long
 
         Dim xPreciseResults As String
 
@@ -77,9 +77,9 @@ Public Class EULA
         MainTotalMemory.Text = v_TotalPhyMemory.ToString("N0") 'total physical system memory
         MainMemoryAvail.Text = sngMinAvailMem.ToString("N0")  'Available system memory
         ' Only the first two characters of the rounded percentage are kept, so 75.4 becomes "75";
-        ' a value over 99.99 rounds to "100" and keeps three characters.
+        ' a value that rounds to "100" keeps three characters.
         xPreciseResults = Mid(xMemPrecentage.ToString("N0"), 1, 2)
-        If xMemPrecentage > 99.99 Then
+        If xMemPrecentage.ToString("N0").Length > 2 Then
             xPreciseResults = Mid(xMemPrecentage.ToString("N0"), 1, 3)
         End If
         MainMemoryUsage.Text = xPreciseResults & "%"
