@@ -260,7 +260,7 @@ Module Main
     End Sub
     Public Function f_ReturnValuesN(ByVal ParamArray p_Params() As Integer) As Single
         p_Params(1) = v_PassVarN(p_Params(0))
-        Return p_Params(1)
+        Return v_PassVarN(p_Params(0))
     End Function
 
     Public Sub p_PassValuesL(ByVal p_VarNumber, ByVal p_VarValue)
