@@ -18,7 +18,7 @@ Public Class MainMenu
         iMinor = My.Application.Info.Version.Minor
         iBuild = My.Application.Info.Version.Build
         iRevision = My.Application.Info.Version.Revision
-        v_ProductVersion = Trim(iMajor.ToString) & "." & Trim(iMinor.ToString) & "." & Trim(iBuild.ToString) & "" & Trim(iRevision.ToString)
+        v_ProductVersion = Trim(iMajor.ToString) & "." & Trim(iMinor.ToString) & "." & Trim(iBuild.ToString) & "." & Trim(iRevision.ToString)
 
         Dim is_NetworkDeployed As Boolean = My.Application.IsNetworkDeployed
         MainInfo.Text = "______________________________________________" & vbCrLf & "Product Version: " & Trim(v_ProductVersion) _
