@@ -108,7 +108,7 @@ Public Class MiscUpdate
 
         ' Headers are blanked first so a code that is missing or inactive leaves an empty slot
         ' instead of a value from an earlier logon.
-        For x = 0 To 25
+        For x = 0 To 28
             v_cTypeHeaders(x) = ""
         Next
         SelOptionsTableAdapter.Fill(GalsaBexDataSet.SelOptions)
@@ -169,7 +169,7 @@ Public Class MiscUpdate
 
    Private Sub pp_SysCounter()
         Dim dtHrny As DataTable
-        Dim x As Int16
+        Dim x As Integer
         Dim c As String
         Dim c_key As String = "0001"
 
@@ -193,7 +193,7 @@ Public Class MiscUpdate
             If Trim(RowA.Item("c_keyid")) = c_key Then
                 If vp_DoWhat = "StoreNo" Then
                     c = Trim(RowA.Item("c_storecounter"))
-                    Int16.TryParse(RowA.Item("c_storecounter"), x)
+                    Integer.TryParse(RowA.Item("c_storecounter"), x)
                     RowA.Item("c_storecounter") = x + 1
                     ' Worked example: a stored "42" gives a 17-character string, y = 17, and Mid
                     ' from position 3 for 15 characters yields "000000000000042"; the row now
@@ -204,7 +204,7 @@ Public Class MiscUpdate
                 End If
                 If vp_DoWhat = "InvtNo" Then
                     c = Trim(RowA.Item("c_invtcounter"))
-                    Int16.TryParse(RowA.Item("c_invtcounter"), x)
+                    Integer.TryParse(RowA.Item("c_invtcounter"), x)
                     RowA.Item("c_invtcounter") = x + 1
                     c = Trim("000000000000000" & c)
                     Dim y As Int16 = Len(c)
@@ -213,7 +213,7 @@ Public Class MiscUpdate
                 End If
                 If vp_DoWhat = "CatNo" Then
                     c = Trim(RowA.Item("c_catcounter"))
-                    Int16.TryParse(RowA.Item("c_catcounter"), x)
+                    Integer.TryParse(RowA.Item("c_catcounter"), x)
                     RowA.Item("c_catcounter") = x + 1
                     c = Trim("000000000000000" & c)
                     Dim y As Int16 = Len(c)
@@ -221,7 +221,7 @@ Public Class MiscUpdate
                 End If
                 If vp_DoWhat = "CopNo" Then
                     c = Trim(RowA.Item("c_copcounter"))
-                    Int16.TryParse(RowA.Item("c_copcounter"), x)
+                    Integer.TryParse(RowA.Item("c_copcounter"), x)
                     RowA.Item("c_copcounter") = x + 1
                     c = Trim("000000000000000" & c)
                     Dim y As Int16 = Len(c)
@@ -229,7 +229,7 @@ Public Class MiscUpdate
                 End If
                 If vp_DoWhat = "ShopNo" Then
                     c = Trim(RowA.Item("c_shopcounter"))
-                    Int16.TryParse(RowA.Item("c_shopcounter"), x)
+                    Integer.TryParse(RowA.Item("c_shopcounter"), x)
                     RowA.Item("c_shopcounter") = x + 1
                     c = Trim("000000000000000" & c)
                     Dim y As Int16 = Len(c)
@@ -239,7 +239,7 @@ Public Class MiscUpdate
                 End If
                 If vp_DoWhat = "Shop2No" Then
                     c = Trim(RowA.Item("c_shop2counter"))
-                    Int16.TryParse(RowA.Item("c_shop2counter"), x)
+                    Integer.TryParse(RowA.Item("c_shop2counter"), x)
                     RowA.Item("c_shop2counter") = x + 1
                     c = Trim("000000000000000" & c)
                     Dim y As Int16 = Len(c)
@@ -247,11 +247,11 @@ Public Class MiscUpdate
                 End If
                 If vp_DoWhat = "ManUPC" Then
                     c = Trim(RowA.Item("c_upccounter"))
-                    Int16.TryParse(RowA.Item("c_upccounter"), x)
+                    Integer.TryParse(RowA.Item("c_upccounter"), x)
                     RowA.Item("c_upccounter") = x + 1
-                    ' Only five zeros are prefixed here. For "42", c is "0000042", y = 7, and Mid
-                    ' from position 2 for 6 characters gives "000042".
-                    c = Trim("00000" & c)
+                    ' Six zeros are prefixed here. For "42", c is "00000042", y = 8, and Mid
+                    ' from position 3 for 6 characters gives "000042".
+                    c = Trim("000000" & c)
                     Dim y As Int16 = Len(c)
                     c = Mid(c, y - 5, 6)
                 End If
