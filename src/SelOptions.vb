@@ -212,7 +212,8 @@ Public Class SelOptions
         Dim v_GetCurrentKey As String = C_keyidTextBox.Text
         p_WriteBoundValues(Me, Me.SelOptionsBindingSource)
         SelOptionsBindingSource.EndEdit()
-        SelOptionsBindingSource.Position = SelOptionsBindingSource.Find("c_keyid", v_GetCurrentKey)
+        Dim v_FoundIndex As Integer = SelOptionsBindingSource.Find("c_keyid", v_GetCurrentKey)
+        If v_FoundIndex >= 0 Then SelOptionsBindingSource.Position = v_FoundIndex
         SelOptionsDataGridView.Refresh()
         ' Only a new row consumes a key number, so later adds propose the next one.
         If vp_IncMentCounter Then vp_KeyIDCount += CShort(1)
@@ -277,8 +278,8 @@ Public Class SelOptions
             Next
         End If
 
-        ' The type comes from the active filter, and the code from the navigator position, e.g.
-        ' position 5 gives "005"; code "000" makes the row a level-1 header.
+        ' The type comes from the active filter, and the code is one above the highest code already
+        ' used in that type, e.g. highest "004" gives "005"; code "000" makes the row a level-1 header.
         If v_IsValidInput Then
             C_keyidTextBox.Enabled = False
             vp_AddingNewItem = False
@@ -342,7 +343,14 @@ Public Class SelOptions
             C_keyidTextBox.Text = Mid(v_KeyIDString, (v_VarLen - 2), 3)
         ElseIf v_SetID = CShort(2) Then
             Dim v_CodeIDString As String
-            v_CodeIDString = BindingNavigatorPositionItem.Text
+            Dim v_MaxCode As Integer = 0
+            For Each v_row As DataRow In GalsaBexDataSet.SelOptions.Rows
+                If v_row.RowState = DataRowState.Deleted Then Continue For
+                Dim v_Code As Integer
+                If v_row("c_typeid").ToString() = C_typeidTextBox.Text AndAlso _
+                        Integer.TryParse(v_row("c_codeid").ToString(), v_Code) AndAlso v_Code > v_MaxCode Then v_MaxCode = v_Code
+            Next
+            v_CodeIDString = CStr(v_MaxCode + 1)
             v_CodeIDString = "000" & Trim(v_CodeIDString)
             Dim v_VarLen As Short = CShort(Len(Trim(v_CodeIDString)))
             C_codeidTextBox.Text = Mid(v_CodeIDString, (v_VarLen - 2), 3)
