@@ -115,7 +115,7 @@ Public Class SendeMail
                             If Not IsDBNull(x_Row.Item("c_company")) Then
                                 vp_UserFullName = Trim(x_Row.Item("c_company"))
                             End If
-                            If x_Row.Item("c_sslon") = True Then
+                            If Not IsDBNull(x_Row.Item("c_sslon")) AndAlso x_Row.Item("c_sslon") = True Then
                                 vp_UseSSL = True
                             End If
                             ' Set only when a matching row exists. The emptiness checks below can
@@ -166,6 +166,9 @@ Public Class SendeMail
             vp_cReturnStatus = False
             p_PassValuesL(5, vp_cReturnStatus)
             Me.Close()
+        Else
+            ' The settings are complete; from here on the flag means a confirmed send.
+            vp_GoodEmailSent = False
         End If
         '*********************************************************************************************************************
     End Sub
@@ -261,7 +264,14 @@ Public Class SendeMail
         xx_Email = New MailAddress(Trim(vp_SendFrom.Text), vp_UserFullName, System.Text.Encoding.UTF8)
         ' The first parsed address becomes the MailMessage's primary To recipient, which is why
         ' the To loop below starts at index 1.
-        xx_ReceiveEmail = New MailAddress(Trim(v_SendToAry(0)))
+        Try
+            xx_ReceiveEmail = New MailAddress(Trim(v_SendToAry(0)))
+        Catch ex As Exception
+            'see documentation on "MailAddress"
+            vp_GoodEmailSent = False
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
         xx_mailMessage = New MailMessage(xx_Email, xx_ReceiveEmail)
         ' HTML mode is needed for the <br> tags built above to act as line breaks.
         xx_mailMessage.IsBodyHtml = True
@@ -365,6 +375,7 @@ Public Class SendeMail
         End Try
         '------------------------------------------------------------------------------------------------------------------
         xx_mailMessage.Dispose()
+        xx_Smtp.Dispose()
         xx_Smtp = Nothing
     End Sub
     '******************************************************************************************************************
