@@ -145,6 +145,8 @@ Public Class SysCatalog
         If v_cThreadRunning(1) Then
             '' Wait up to 4 minutes...
             If vp_TimerCounter > 480 Then
+                vp_TimerOnOff = False
+                Timer1.Enabled = False
                 v_Msg = v_ThreadRunMessage
                 v_MsgIcon = 1
                 Call p_GetOkOnly()
@@ -608,6 +610,8 @@ Public Class SysCatalog
                 ' Only Apply and Cancel are enabled, so the edit cannot be left by navigation
                 ' while it is still pending.
                 Call CmdsOnOff(False, False, True, True)
+            ElseIf CmdAddNewRec.Enabled = False Then
+                CmdApply.Enabled = False
             End If
         End If
     End Sub
