@@ -159,6 +159,8 @@ Public Class SysCatalog2
 
         If DeclareSystemVar.v_cThreadRunning(1) = True Then
             If vp_TimerCounter > 480 Then 'ABORT.
+                vp_TimerOnOff = False
+                Timer1.Enabled = False
                 DeclareSystemVar.v_Msg = DeclareSystemVar.v_ThreadRunMessage
                 DeclareSystemVar.v_MsgIcon = 1 'Critical Abort
                 Main.p_GetOkOnly()
@@ -632,6 +634,8 @@ Public Class SysCatalog2
         If Me.CmdAddNewRec.Enabled = False And cGoodText = True Then
             Main.f_GetStrDate(True)
             CmdsOnOff(False, False, True, True)
+        ElseIf Me.CmdAddNewRec.Enabled = False Then
+            Me.CmdApply.Enabled = False
         End If
         Exit Sub
     End Sub
