@@ -12,7 +12,8 @@ Public Class SysEmpty
     Dim vp_AllowSaveAll As Boolean = 0
     ''' <summary>
     ''' Report numbers of deleted Master rows, waiting for their signature images to be removed at
-    ''' save time; the loops use slots 0 through 4999, and an empty string marks a free slot.
+    ''' save time; the loops use every slot, the array grows when all are filled, and an empty
+    ''' string marks a free slot.
     ''' </summary>
     Dim vp_DeletedCodes(5000) As String
     ''' <summary>
@@ -101,9 +102,8 @@ Public Class SysEmpty
 
     ''' <summary>
     ''' Recomputes whether the delete button is enabled after any box is clicked. Every ticked
-    ''' visible box also ticks the hidden m_Shopping box, and nothing here unticks it, so once any
-    ''' table has been ticked the last test keeps the button enabled even if all visible boxes are
-    ''' cleared later.
+    ''' visible box also ticks the hidden m_Shopping box, which is unticked first on each click, so
+    ''' the button is disabled again once all visible boxes are cleared.
     ''' </summary>
     Private Sub AnyCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_Address.Click, m_Category.Click, _
       m_ReportsWDO.Click, m_DetailsWDO.Click, m_Coupons.Click, m_Shopping.Click
@@ -111,6 +111,7 @@ Public Class SysEmpty
         ' If any option is clicked enable delete ability.
         '
         Dim cHoldAnyYes As Boolean = 0
+        m_Shopping.CheckState = CheckState.Unchecked
         '
         If m_Address.CheckState = CheckState.Checked Then
             cHoldAnyYes = 1
@@ -317,8 +318,9 @@ Public Class SysEmpty
     End Sub
 
     ''' <summary>
-    ''' Works on vp_DeletedCodes with two commands: "Empty" blanks slots 0 to 4999, and "AddCode"
-    ''' stores cRptNo in the lowest blank slot; any other v_SetID does nothing.
+    ''' Works on vp_DeletedCodes with two commands: "Empty" blanks every slot, and "AddCode"
+    ''' stores cRptNo in the lowest blank slot, growing the array when none is free; any other
+    ''' v_SetID does nothing.
     ''' </summary>
     Private Sub f_SetUpDelete(ByVal v_SetID As String, ByVal cRptNo As String)
 
@@ -331,7 +333,7 @@ Public Class SysEmpty
             ' Lets empty the last of them...
             '
             Dim v_Count As Integer = 0
-            Do Until v_Count > 4999
+            Do Until v_Count > UBound(vp_DeletedCodes)
                 vp_DeletedCodes(v_Count) = ""
                 v_Count = v_Count + 1
             Loop
@@ -342,15 +344,17 @@ Public Class SysEmpty
             ' Add a signature code the next available spot...
             '
             Dim v_Count2 As Integer = 0
-            Do Until v_Count2 > 4999
+            Do Until v_Count2 > UBound(vp_DeletedCodes)
                 ' The first blank slot is used, so codes keep the order in which rows were marked;
-                ' if slots 0 to 4999 are all filled, the loop ends without storing cRptNo.
+                ' if every slot is filled, the array grows by one slot to hold cRptNo.
                 If f_IsStringEmpty(vp_DeletedCodes(v_Count2)) Then
                     vp_DeletedCodes(v_Count2) = cRptNo
-                    Exit Do
+                    Return
                 End If
                 v_Count2 = v_Count2 + 1
             Loop
+            ReDim Preserve vp_DeletedCodes(v_Count2)
+            vp_DeletedCodes(v_Count2) = cRptNo
             Return
         End If
 
@@ -371,7 +375,7 @@ Public Class SysEmpty
         Dim cJpegPath As String = Application.StartupPath
         Dim cSigName As String = ""
         Dim v_Count As Integer = 0
-        Do Until v_Count > 4999
+        Do Until v_Count > UBound(vp_DeletedCodes)
             If Not f_IsStringEmpty(vp_DeletedCodes(v_Count)) Then
                 ' Example: for report number " 1024 " the trimmed path is the startup folder
                 ' followed by \JALRATOJpegs\1024.jpg.
