@@ -108,6 +108,7 @@ Public Class SysPrtReports
             v_MsgIcon = 3
             Call p_GetOkOnly()
             Me.Close()
+            Exit Sub
         End Try
 
 
@@ -172,7 +173,9 @@ Public Class SysPrtReports
 
             Catch ex As Exception
                 MsgBox(ex.Message & " (1)", MsgBoxStyle.Critical)
+                v_WorkProGressBar.Hide()
                 Me.Close()
+                Exit Sub
             End Try
 
             ' Runs after the load, so the placeholders it searches for are the ones just read from
@@ -996,8 +999,8 @@ Public Class SysPrtReports
         objProcessStartInfo.Verb = "open"
         Process.Start(objProcessStartInfo)
 
-        ' Sets the tick period and clears the counter for the reload prompt. With 500 ms and a
-        ' count of 4, the prompt comes after about two seconds of running timer.
+        ' Sets the tick period, clears the counter and starts the timer for the reload prompt. With
+        ' 500 ms and a count of 4, the prompt comes after about two seconds of running timer.
         Timer1.Interval = 500
         vp_TimerCall = "1"
         vp_TimerCounter = 0
@@ -1235,7 +1238,7 @@ Public Class SysPrtReports
         End If
         ' With Sent To empty, Ordered b and Owner o, To becomes b. Ordered is then skipped as the
         ' To address, so CC falls back to o here.
-        If f_IsStringEmpty(vp_CC) Then
+        If f_IsStringEmpty(vp_CC) AndAlso vp_To <> Me.C_oemailadrTextBox.Text Then
             vp_CC = Me.C_oemailadrTextBox.Text
         End If
 
