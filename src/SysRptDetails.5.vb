@@ -92,6 +92,7 @@ Partial Public Class SysRptDetails
                 Return
             End If
         End If
+        InputsOnOff(False)
         CmdsOnOff(False)
         m_DataTablesUpd = "1234567890ABFL"
         TrdLoadTables()
