@@ -350,10 +350,10 @@ Partial Public Class SysRptDetails
 
             ' Slot 5 goes to the recommendation or the notes field, chosen again by the button
             ' name.
-            If cName.StartsWith("CmdListRecomm") = True Then
+            If cName.StartsWith("CmdListRecomm") = True AndAlso f_IsStringEmpty(f_ReturnValuesC(5, 1)) = False Then
                 Me.Item_C_rmdationTextBox.Text = Trim(f_ReturnValuesC(5, 1))
             End If
-            If cName.StartsWith("CmdListNotes") = True Then
+            If cName.StartsWith("CmdListNotes") = True AndAlso f_IsStringEmpty(f_ReturnValuesC(5, 1)) = False Then
                 Me.Item_C_notesTextBox.Text = Trim(f_ReturnValuesC(5, 1))
             End If
         End If
@@ -385,9 +385,9 @@ Partial Public Class SysRptDetails
     ''' </summary>
     Private Sub CmdCancelEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdCancelEdit.Click
 
+        vp_AddMode = False
         Me.DetailsBindingSource.CancelEdit()
 
-        vp_AddMode = False
         vp_HasCleared = False
 
         Call InputsOnOffD(False)
