@@ -191,7 +191,7 @@ Module Main
     Public Sub p_SysMemoryTest()
         v_IsMemoryOverLimit = False
         Dim vSysMemAvail As ULong
-        Dim vGCusage As Integer
+        Dim vGCusage As Long
         Dim vMemUsage As Decimal
         Dim vFinalUsage As Decimal
         Dim vStatStr As String
@@ -206,7 +206,7 @@ Module Main
         EULA.MainTotalMemory.Text = v_TotalPhyMemory.ToString("N0")
         EULA.MainMemoryAvail.Text = vSysMemAvail.ToString("N0")
         vStatStr = Mid$(vMemUsage.ToString("N0"), 1, 2)
-        If Convert.ToDouble(vMemUsage) > 99.99 Then
+        If vMemUsage.ToString("N0").Length > 2 Then
             vStatStr = Mid$(vMemUsage.ToString("N0"), 1, 3)
         End If
         EULA.MainMemoryUsage.Text = vStatStr & "%"
@@ -221,7 +221,7 @@ Module Main
             vMemUsage = (vMemUsage / v_TotalPhyMemory) * 100
             EULA.MainMemoryAvail.Text = vSysMemAvail.ToString("N0")
             vStatStr = Mid$(vMemUsage.ToString("N0"), 1, 2)
-            If Convert.ToDouble(vMemUsage) > 99.99 Then
+            If vMemUsage.ToString("N0").Length > 2 Then
                 vStatStr = Mid$(vMemUsage.ToString("N0"), 1, 3)
             End If
             EULA.MainMemoryUsage.Text = vStatStr & "%"
