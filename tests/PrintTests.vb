@@ -192,8 +192,8 @@ Public Class PrintTests
 
     <Fact>
     Public Sub EmailIsRefusedWithoutAddressesAndABadAddressSendsNothing()
-        Dim refused As List(Of String) = Nothing, failed As List(Of String) = Nothing
-        Dim shown As String = "", stayedOpen As Boolean = False
+        Dim refused As List(Of String) = Nothing, failed As New List(Of String)
+        Dim shown As New List(Of String), stayedOpen As New List(Of Boolean)
         OnUi(Sub()
                  ' No e-mail address in the report: Print Reports refuses before SendeMail opens.
                  Dim menu As GalsaBex.MainMenu = StartWithReport("UPDATE [Master] SET [c_bemailadr] = '', [c_oemailadr] = '', [c_semailadr] = '';")
@@ -209,35 +209,38 @@ Public Class PrintTests
                          Return True
                      End Function)
                  menu.Close()
-                 ' A malformed Ordered By address: the send stops with the address error and SendeMail stays open.
-                 menu = StartWithReport("UPDATE [SysData] SET [c_emailport] = '1';UPDATE [Master] SET [c_bemailadr] = 'bob at buyer';")
-                 asked = False
-                 Dim sent As Boolean = False
-                 failed = ThroughPrintReports(menu,
-                     Function(f)
-                         If TypeOf f Is GalsaBex.SysPrtReports AndAlso Not asked Then
-                             asked = True
-                             f.BeginInvoke(New MethodInvoker(Sub()
-                                                                 Click(f, "CmdEmail")
-                                                                 f.Close()
-                                                             End Sub))
-                         ElseIf TypeOf f Is GalsaBex.SendeMail AndAlso Not sent Then
-                             sent = True
-                             f.BeginInvoke(New MethodInvoker(Sub()
-                                                                 Click(f, "CmdApply")
-                                                                 stayedOpen = f.Visible
-                                                                 f.Close()
-                                                             End Sub))
-                         ElseIf f.GetType().Name = "MessageBoxForm" AndAlso sent AndAlso shown = "" Then
-                             shown = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
-                         End If
-                         Return TypeOf f Is GalsaBex.SysPrtReports OrElse TypeOf f Is GalsaBex.SendeMail
-                     End Function)
-                 menu.Close()
+                 ' A malformed Ordered By (CC) or Sent To (To) address: the send stops with the address error and SendeMail stays open.
+                 For Each bad As String In {"[c_bemailadr] = 'bob at buyer'", "[c_semailadr] = 'sam at sender'"}
+                     menu = StartWithReport("UPDATE [SysData] SET [c_emailport] = '1';UPDATE [Master] SET " & bad & ";")
+                     asked = False
+                     Dim sent As Boolean = False, first As Boolean = True
+                     failed.AddRange(ThroughPrintReports(menu,
+                         Function(f)
+                             If TypeOf f Is GalsaBex.SysPrtReports AndAlso Not asked Then
+                                 asked = True
+                                 f.BeginInvoke(New MethodInvoker(Sub()
+                                                                     Click(f, "CmdEmail")
+                                                                     f.Close()
+                                                                 End Sub))
+                             ElseIf TypeOf f Is GalsaBex.SendeMail AndAlso Not sent Then
+                                 sent = True
+                                 f.BeginInvoke(New MethodInvoker(Sub()
+                                                                     Click(f, "CmdApply")
+                                                                     stayedOpen.Add(f.Visible)
+                                                                     f.Close()
+                                                                 End Sub))
+                             ElseIf f.GetType().Name = "MessageBoxForm" AndAlso sent AndAlso first Then
+                                 first = False
+                                 shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                             End If
+                             Return TypeOf f Is GalsaBex.SysPrtReports OrElse TypeOf f Is GalsaBex.SendeMail
+                         End Function))
+                     menu.Close()
+                 Next
              End Sub)
         Assert.Contains("No email Address - You should enter at least one email address...", refused)
-        Assert.Equal("The specified string is not in the form required for an e-mail address.", shown)
-        Assert.True(stayedOpen)
+        Assert.Equal(Enumerable.Repeat("The specified string is not in the form required for an e-mail address.", 2), shown)
+        Assert.Equal({True, True}, stayedOpen)
         Assert.DoesNotContain("eMail has been sent...", failed)
     End Sub
 

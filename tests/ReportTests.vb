@@ -160,6 +160,11 @@ Public Class ReportTests
                  Assert.False(File.Exists(jpg))
                  Assert.Equal({"00000001"}, Sql("SELECT c_rptno FROM Master").Select(Function(r) CStr(r(0))))
                  Assert.Empty(Sql("SELECT * FROM Details"))
+                 ' Counters go on past 32767 and are not handed out again.
+                 Sql("UPDATE SysData SET c_invtcounter = 40000, c_shopcounter = 40000")
+                 WithReports(Sub(f) AddReport(f, "3 Ash Lane"))
+                 Assert.Equal(40001D, CDec(Sql("SELECT c_invtcounter FROM SysData").Single()(0)))
+                 Assert.Equal("0000040000", CStr(Sql("SELECT c_keyid FROM Master WHERE c_rptno = @p0", "00040000").Single()(0)))
              End Sub)
     End Sub
 

@@ -142,6 +142,10 @@ Public Class SetupScreenTests
                          Type(f, "C_rmdationTextBox", "   ")
                          Assert.False(Find(Of Button)(f, "CmdApply").Enabled)
                          Type(f, "C_rmdationTextBox", "Treat with borate")
+                         ' Cleared again, the box turns Apply back off.
+                         Find(Of TextBox)(f, "C_rmdationTextBox").Text = ""
+                         Assert.False(Find(Of Button)(f, "CmdApply").Enabled)
+                         Type(f, "C_rmdationTextBox", "Treat with borate")
                          Click(f, "CmdApply")
                          ClickItem(f, "CmdAddNewRec")
                          Type(f, "C_rmdationTextBox", "Treat with borate ")

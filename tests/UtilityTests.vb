@@ -127,6 +127,10 @@ Public Class UtilityTests
                  Using answerer As New DialogAnswerer(Function(f)
                                                           If Not TypeOf f Is GalsaBex.SysEmpty OrElse v_cThreadRunning(1) Then Return False
                                                           Using confirm As New DialogAnswerer(Function(m) False)
+                                                              ' A box ticked and unticked again leaves Delete off.
+                                                              Click(f, "m_Category")
+                                                              Click(f, "m_Category")
+                                                              Assert.False(Find(Of ToolStrip)(f, "BaseBindingNavigator").Items("CmdDeleteRec").Enabled)
                                                               Click(f, "m_Address")
                                                               Click(f, "m_ReportsWDO")
                                                               ClickItem(f, "CmdDeleteRec")
