@@ -75,7 +75,7 @@ Public Class MiscUpdate
     End Sub
   
     Private Sub pp_UserLogOn()
-        Dim dtHrny As DataTable
+        Dim dtSysData As DataTable
         Dim x As Short
         Dim dtHead As DataTable
         Dim c_key As String = "0001"
@@ -86,8 +86,8 @@ Public Class MiscUpdate
         ' ClearBeforeFill is set on both adapters, so each Fill replaces the table's rows rather
         ' than appending to them.
         SysDataTableAdapter.Fill(GalsaBexDataSet.SysData)
-        dtHrny = GalsaBexDataSet.SysData
-        For Each RowA As DataRow In dtHrny.Rows
+        dtSysData = GalsaBexDataSet.SysData
+        For Each RowA As DataRow In dtSysData.Rows
             ' Reading Item on a deleted row throws, so such rows are skipped before any field is
             ' read.
             If RowA.RowState = DataRowState.Deleted Then
@@ -168,7 +168,7 @@ Public Class MiscUpdate
     End Sub
 
    Private Sub pp_SysCounter()
-        Dim dtHrny As DataTable
+        Dim dtSysData As DataTable
         Dim x As Integer
         Dim c As String
         Dim c_key As String = "0001"
@@ -181,8 +181,8 @@ Public Class MiscUpdate
         x = -1
         c = "NOGOOD00"
         SysDataTableAdapter.Fill(GalsaBexDataSet.SysData)
-        dtHrny = GalsaBexDataSet.SysData
-        For Each RowA As DataRow In dtHrny.Rows
+        dtSysData = GalsaBexDataSet.SysData
+        For Each RowA As DataRow In dtSysData.Rows
             If RowA.RowState = DataRowState.Deleted Then
                 Continue For
             End If
