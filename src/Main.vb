@@ -259,7 +259,6 @@ Module Main
         v_PassVarN(p_VarNumber) = p_VarValue
     End Sub
     Public Function f_ReturnValuesN(ByVal ParamArray p_Params() As Integer) As Single
-        p_Params(1) = v_PassVarN(p_Params(0))
         Return v_PassVarN(p_Params(0))
     End Function
 
