@@ -366,16 +366,11 @@ Public Class ReportTests
                                    Find(Of ComboBox)(d, "m_ReportCombo").SelectedIndex = 2
                                    Assert.EndsWith("\JALRATODiagrams\Diagram_03.jpg", picture.ImageLocation)
                                    Assert.True(File.Exists(Path.Combine(AppFolder, "JALRATODiagrams", "Diagram_03.jpg")))
-                                   ' Open starts Paint on a copy, then offers to reload.
-                                   Using answerer As New DialogAnswerer(Function(m) False)
-                                       Click(d, "CmdOpenWord")
-                                       Dim until As Date = Date.Now.AddSeconds(30)
-                                       Do While answerer.Messages.Count = 0 AndAlso Date.Now < until
-                                           Application.DoEvents()
-                                           Threading.Thread.Sleep(20)
-                                       Loop
-                                       Assert.Equal({v_AfterOpenMessage}, answerer.Messages)
-                                   End Using
+                                   ' Open starts Paint on a copy, then offers to reload it; Yes shows the copy.
+                                   Assert.Equal({v_AfterOpenMessage}, Answering(Sub()
+                                                                                    Click(d, "CmdOpenWord")
+                                                                                    WaitFor(Function() picture.ImageLocation.EndsWith("Temp_Diagram_03.jpg"))
+                                                                                End Sub))
                                    Assert.StartsWith("mspaint ", File.ReadAllLines(Environment.GetEnvironmentVariable("HOSTS_LOG")).Last())
                                    ' Lock In Diagram copies the shown diagram to JALRATOJpegs\<report number>.jpg.
                                    File.Delete(jpg)
