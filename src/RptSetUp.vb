@@ -65,11 +65,12 @@ Public Class RptSetUp
 
         Try
             Main.p_ProGressBar(True, "Loading Report Form - " & vp_RptName, 1)
-            ' If the load fails, the box keeps its previous text, but the flags below are still
-            ' reset.
+            ' If the load fails, the box is emptied, so that no other report's text can be saved
+            ' over this template; the flags below are still reset.
             Me.RichTextBox1.LoadFile(vp_LoadPath1, RichTextBoxStreamType.RichText)
             Main.p_ProGressBar(False, "Loading Report Form - " & vp_RptName, 0)
         Catch EX As Exception
+            Me.RichTextBox1.Clear()
             MsgBox(EX.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
         End Try
         ' This sits outside the Try so the bar is hidden on failure too.

@@ -157,8 +157,9 @@ Public Class SysPrtReports
         vp_LoadPath1 = Trim(vp_AppStartUpPath) & "\GalsaBex\" & vp_RptName
         vp_SavePath1 = Trim(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)) & "\" & "Temp_" & vp_RptName
 
-        ' A missing template stops here with a message. The previous document stays in
-        ' RichTextBox1 and this call does not re-enable CmdOpenWord.
+        ' A missing template stops here with a message. RichTextBox1 is emptied, so that the
+        ' previous report is not printed or sent as this one, and this call does not re-enable
+        ' CmdOpenWord.
         If My.Computer.FileSystem.FileExists(vp_LoadPath1) Then
             ' Copying first means that edits, WordPad changes and the saved fill all go to the
             ' copy, while the template stays unchanged for the next job.
@@ -182,6 +183,7 @@ Public Class SysPrtReports
             ' the template.
             Call InsertData()
         Else
+            Me.RichTextBox1.Clear()
             v_Msg = "This Report Document - " & vp_RptName & " ... cannot be found in the default path (1)..."
             v_MsgIcon = 1
             Call p_GetOkOnly()

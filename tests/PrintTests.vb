@@ -306,6 +306,43 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub AReportTemplateThatCannotBeLoadedLeavesNoOtherReportsTextToSaveOrPrint()
+        Dim template As String = Path.Combine(AppFolder, "GalsaBex", "JALRATOReport_02.rtf")
+        Dim shown As New List(Of String)
+        ' Picks Report-02 on the screen once, reads the box after the load's message and closes.
+        Dim pickSecond As Func(Of Type, Func(Of Form, Boolean)) = Function(screen)
+                                                                      Dim picked As Boolean = False
+                                                                      Return Function(f)
+                                                                                 If Not f.GetType() Is screen Then Return False
+                                                                                 If Not picked Then
+                                                                                     picked = True
+                                                                                     f.BeginInvoke(New MethodInvoker(Sub()
+                                                                                                                         Find(Of ComboBox)(f, "m_ReportCombo").SelectedIndex = 1
+                                                                                                                         shown.Add(Find(Of RichTextBox)(f, "RichTextBox1").Text)
+                                                                                                                         f.Close()
+                                                                                                                     End Sub))
+                                                                                 End If
+                                                                                 Return True
+                                                                             End Function
+                                                                  End Function
+        File.Move(template, template & ".away")
+        Try
+            OnUi(Sub()
+                     Dim menu As GalsaBex.MainMenu = StartWithReport()
+                     Using answerer As New DialogAnswerer(pickSecond(GetType(GalsaBex.RptSetUp)))
+                         ClickItem(menu, "ToolStripFileRptSetup")
+                     End Using
+                     ThroughPrintReports(menu, pickSecond(GetType(GalsaBex.SysPrtReports)))
+                     menu.Close()
+                 End Sub)
+        Finally
+            File.Move(template & ".away", template)
+        End Try
+        ' Neither screen keeps Report-01's text under Report-02's name.
+        Assert.Equal({"", ""}, shown)
+    End Sub
+
+    <Fact>
     Public Sub DiagramTemplatesPreviewEachDiagramOpenPaintWithReloadAndRefresh()
         Dim headers As New List(Of String), locations As New List(Of String)
         Dim paint As String = "", afterRefresh As String = ""
