@@ -299,7 +299,7 @@ Public Class SelOptions
     ''' proposed key and focus moves to the key box, whose Validated handler continues the flow.
     ''' </summary>
     Private Sub CmdAddNewRec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdAddNewRec.Click
-        Dim v_passwordID As String = "$642"
+        Dim v_passwordID As String = My.Settings.AdminPassword
         Dim prompt As String = "Please enter the Admin Editer Password:"
         Dim title As String = "Admin Security"
         Dim defaultValue As String = ""
@@ -370,7 +370,7 @@ Public Class SelOptions
             Exit Sub
         End If
 
-        Dim v_passwordID As String = "$642"
+        Dim v_passwordID As String = My.Settings.AdminPassword
         Dim prompt As String = "Please enter the Admin Delete Password:"
         Dim title As String = "Admin Security"
         Dim defaultValue As String = ""
@@ -526,7 +526,7 @@ Public Class SelOptions
     ''' </summary>
     Private Sub GetPassword()
         vp_IsThisNordara = True
-        Dim v_passwordID As String = "$642"
+        Dim v_passwordID As String = My.Settings.AdminPassword
         Dim prompt As String = "Please enter the Admin Editer Password:"
         Dim title As String = "Admin Security"
         Dim defaultValue As String = ""
